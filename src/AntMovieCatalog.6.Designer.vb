@@ -6,8 +6,256 @@ Imports System
 Partial Public Class AntMovieCatalog
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class CustomFieldsDataTable
         Inherits Global.System.Data.TypedTableBase(Of CustomFieldsRow)
+        
+        Private columnCustomField1 As Global.System.Data.DataColumn
+        
+        Private columnCustomField2 As Global.System.Data.DataColumn
+        
+        Private columnCustomField3 As Global.System.Data.DataColumn
+        
+        Private columnCustomField4 As Global.System.Data.DataColumn
+        
+        Private columnCustomField5 As Global.System.Data.DataColumn
+        
+        Private columnEdition As Global.System.Data.DataColumn
+        
+        Private columnMovie_Id As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CustomFields"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomField1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomField1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomField2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomField2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomField3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomField3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomField4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomField4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CustomField5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustomField5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EditionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEdition
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Movie_IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMovie_Id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CustomFieldsRow
+            Get
+                Return CType(Me.Rows(index),CustomFieldsRow)
+            End Get
+        End Property
+        
+        Public Event CustomFieldsRowChanging As CustomFieldsRowChangeEventHandler
+        
+        Public Event CustomFieldsRowChanged As CustomFieldsRowChangeEventHandler
+        
+        Public Event CustomFieldsRowDeleting As CustomFieldsRowChangeEventHandler
+        
+        Public Event CustomFieldsRowDeleted As CustomFieldsRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddCustomFieldsRow(ByVal row As CustomFieldsRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddCustomFieldsRow( _
+                    ByVal CustomField1 As String,  _
+                    ByVal CustomField2 As String,  _
+                    ByVal CustomField3 As String,  _
+                    ByVal CustomField4 As String,  _
+                    ByVal CustomField5 As String,  _
+                    ByVal Edition As String,  _
+                    ByVal parentMovieRowByMovie_CustomFields As MovieRow) As CustomFieldsRow
+            Dim rowCustomFieldsRow As CustomFieldsRow = CType(Me.NewRow,CustomFieldsRow)
+            Dim columnValuesArray() As Object = New Object() {CustomField1, CustomField2, CustomField3, CustomField4, CustomField5, Edition, Nothing}
+            If (Not (parentMovieRowByMovie_CustomFields) Is Nothing) Then
+                columnValuesArray(6) = parentMovieRowByMovie_CustomFields(56)
+            End If
+            rowCustomFieldsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCustomFieldsRow)
+            Return rowCustomFieldsRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CustomFieldsDataTable = CType(MyBase.Clone,CustomFieldsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CustomFieldsDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnCustomField1 = MyBase.Columns("CustomField1")
+            Me.columnCustomField2 = MyBase.Columns("CustomField2")
+            Me.columnCustomField3 = MyBase.Columns("CustomField3")
+            Me.columnCustomField4 = MyBase.Columns("CustomField4")
+            Me.columnCustomField5 = MyBase.Columns("CustomField5")
+            Me.columnEdition = MyBase.Columns("Edition")
+            Me.columnMovie_Id = MyBase.Columns("Movie_Id")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnCustomField1 = New Global.System.Data.DataColumn("CustomField1", GetType(String), Nothing, Global.System.Data.MappingType.Attribute)
+            MyBase.Columns.Add(Me.columnCustomField1)
+            Me.columnCustomField2 = New Global.System.Data.DataColumn("CustomField2", GetType(String), Nothing, Global.System.Data.MappingType.Attribute)
+            MyBase.Columns.Add(Me.columnCustomField2)
+            Me.columnCustomField3 = New Global.System.Data.DataColumn("CustomField3", GetType(String), Nothing, Global.System.Data.MappingType.Attribute)
+            MyBase.Columns.Add(Me.columnCustomField3)
+            Me.columnCustomField4 = New Global.System.Data.DataColumn("CustomField4", GetType(String), Nothing, Global.System.Data.MappingType.Attribute)
+            MyBase.Columns.Add(Me.columnCustomField4)
+            Me.columnCustomField5 = New Global.System.Data.DataColumn("CustomField5", GetType(String), Nothing, Global.System.Data.MappingType.Attribute)
+            MyBase.Columns.Add(Me.columnCustomField5)
+            Me.columnEdition = New Global.System.Data.DataColumn("Edition", GetType(String), Nothing, Global.System.Data.MappingType.Attribute)
+            MyBase.Columns.Add(Me.columnEdition)
+            Me.columnMovie_Id = New Global.System.Data.DataColumn("Movie_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Hidden)
+            MyBase.Columns.Add(Me.columnMovie_Id)
+            Me.columnCustomField1.Namespace = ""
+            Me.columnCustomField2.Namespace = ""
+            Me.columnCustomField3.Namespace = ""
+            Me.columnCustomField4.Namespace = ""
+            Me.columnCustomField5.Namespace = ""
+            Me.columnEdition.Namespace = ""
+            Me.columnMovie_Id.Namespace = ""
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewCustomFieldsRow() As CustomFieldsRow
+            Return CType(Me.NewRow,CustomFieldsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CustomFieldsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CustomFieldsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.CustomFieldsRowChangedEvent) Is Nothing) Then
+                RaiseEvent CustomFieldsRowChanged(Me, New CustomFieldsRowChangeEvent(CType(e.Row,CustomFieldsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.CustomFieldsRowChangingEvent) Is Nothing) Then
+                RaiseEvent CustomFieldsRowChanging(Me, New CustomFieldsRowChangeEvent(CType(e.Row,CustomFieldsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.CustomFieldsRowDeletedEvent) Is Nothing) Then
+                RaiseEvent CustomFieldsRowDeleted(Me, New CustomFieldsRowChangeEvent(CType(e.Row,CustomFieldsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.CustomFieldsRowDeletingEvent) Is Nothing) Then
+                RaiseEvent CustomFieldsRowDeleting(Me, New CustomFieldsRowChangeEvent(CType(e.Row,CustomFieldsRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveCustomFieldsRow(ByVal row As CustomFieldsRow)
+            Me.Rows.Remove(row)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
