@@ -34,7 +34,7 @@ Partial Public Class AntMovieCatalog
         End Property
         
         ''' <summary>
-        ''' Persons is a free text column; it may hold DBNull, so guard reads with IsPersonsNull.
+        ''' Persons is computed by InitExpressions and read-only; guard reads with IsPersonsNull.
         ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Persons() As String
@@ -46,7 +46,7 @@ Partial Public Class AntMovieCatalog
                 End Try
             End Get
             Set
-                ' Stored as given; SetPersonsNull is the way to clear the column.
+                ' The column is read-only, so this and SetPersonsNull throw ReadOnlyException.
                 Me(Me.tableMovie.PersonsColumn) = value
             End Set
         End Property
